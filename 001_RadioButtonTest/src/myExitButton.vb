@@ -1,0 +1,56 @@
+Imports MicroFour.StrataFrame.UI.Windows.Forms
+
+Namespace RadioButtonTest
+<ToolboxBitmap(GetType(System.Windows.Forms.Button))> _
+Public Class myExitButton
+    Inherits Button
+
+    ''' <summary>
+    ''' The base OnClick runs first, so Click subscribers see the click before the form closes.
+    ''' </summary>
+    Protected Overrides Sub OnClick(ByVal e As System.EventArgs)
+        MyBase.OnClick(e)
+
+        Dim myParentForm As System.Windows.Forms.Form
+        myParentForm = GetParentForm()
+        If Not myParentForm Is Nothing Then
+            myParentForm.Close()
+        End If
+    End Sub
+
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        ' The size and text are reset each time the control is created, replacing designer values
+        ' such as the Text "MyExitButton1".
+        Me.Width = 75
+        Me.Height = 23
+        Me.Text = "Exit"
+    End Sub
+
+    ''' <summary>
+    ''' Returns the direct parent if it is a Form. Otherwise it walks the tab order and keeps the
+    ''' last Form found, or returns Nothing.
+    ''' </summary>
+    Private Function GetParentForm()
+        Dim c As System.Windows.Forms.Control
+        Dim tempParent As System.Windows.Forms.Form = Nothing
+        c = Me.Parent
+        If TypeOf c Is System.Windows.Forms.Form Then
+            tempParent = CType(c, System.Windows.Forms.Form)
+            Return tempParent
+        End If
+
+        Do
+            c = Me.GetNextControl(c, True)
+            If Not c Is Nothing Then
+                If TypeOf c Is System.Windows.Forms.Form Then
+                    tempParent = CType(c, System.Windows.Forms.Form)
+                End If
+            End If
+        Loop Until c Is Nothing
+        Return tempParent
+
+    End Function
+
+End Class 
+End Namespace
