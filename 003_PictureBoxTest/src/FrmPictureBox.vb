@@ -28,7 +28,7 @@ Public Class FrmPictureBox
         ' The path depends on the working directory, not the program's folder, as in
         ' images\image1.bmp.
         picImage.Image = System.Drawing.Image.FromFile _
-                (System.IO.Directory.GetCurrentDirectory() & _
-                    ("\images\image" & imageNumber & ".bmp"))
+                (System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), _
+                    "images", "image" & imageNumber & ".bmp"))
     End Sub
 End Class
