@@ -43,6 +43,14 @@ Public Class AppTests
             CType(exitButton, myExitButton).PerformClick()
             Assert.True(form.IsDisposed)
         End Using
+        ' Inside a container, the button closes the form that holds it.
+        Using form As New Form(), panel As New Panel(), exitButton As New myExitButton()
+            panel.Controls.Add(exitButton)
+            form.Controls.Add(panel)
+            form.Show()
+            exitButton.PerformClick()
+            Assert.True(form.IsDisposed)
+        End Using
     End Sub
 
     <Fact>

@@ -28,8 +28,8 @@ Public Class myExitButton
     End Sub
 
     ''' <summary>
-    ''' Returns the direct parent if it is a Form. Otherwise it walks the tab order and keeps the
-    ''' last Form found, or returns Nothing.
+    ''' Returns the direct parent if it is a Form. Otherwise it walks up the parents and returns the
+    ''' first Form found, or Nothing.
     ''' </summary>
     Private Function GetParentForm()
         Dim c As System.Windows.Forms.Control
@@ -41,10 +41,10 @@ Public Class myExitButton
         End If
 
         Do
-            c = Me.GetNextControl(c, True)
+            If Not c Is Nothing Then c = c.Parent
             If Not c Is Nothing Then
                 If TypeOf c Is System.Windows.Forms.Form Then
-                    tempParent = CType(c, System.Windows.Forms.Form)
+                    Return CType(c, System.Windows.Forms.Form)
                 End If
             End If
         Loop Until c Is Nothing
