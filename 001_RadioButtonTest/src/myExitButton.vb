@@ -33,11 +33,9 @@ Public Class myExitButton
     ''' </summary>
     Private Function GetParentForm()
         Dim c As System.Windows.Forms.Control
-        Dim tempParent As System.Windows.Forms.Form = Nothing
         c = Me.Parent
         If TypeOf c Is System.Windows.Forms.Form Then
-            tempParent = CType(c, System.Windows.Forms.Form)
-            Return tempParent
+            Return CType(c, System.Windows.Forms.Form)
         End If
 
         Do
@@ -48,7 +46,7 @@ Public Class myExitButton
                 End If
             End If
         Loop Until c Is Nothing
-        Return tempParent
+        Return Nothing
 
     End Function
 
