@@ -11,7 +11,7 @@ Public Class myExitButton2
     ''' </summary>
     Public Property ParentForm() As System.Windows.Forms.Form
         Get
-            Return (_parentForm)
+            Return _parentForm
         End Get
         Set(ByVal value As System.Windows.Forms.Form)
             _parentForm = value
@@ -31,7 +31,7 @@ Public Class myExitButton2
     Protected Overrides Sub OnClick(e As System.EventArgs)
         MyBase.OnClick(e)
 
-        If (ParentForm) Is Nothing = False Then
+        If Not ParentForm Is Nothing Then
             ParentForm.Close()
         End If
     End Sub

@@ -24,7 +24,7 @@ Public Class FrmPictureBox
     ' traverse through the list of images
     Private Sub picImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picImage.Click
         ' Starting from -1, the first click shows image0, and later clicks cycle 1, 2, 0 again.
-        imageNumber = ((imageNumber + 1)) Mod 3
+        imageNumber = (imageNumber + 1) Mod 3
         ' The image shown before is released once the next one is up, which frees its file.
         Dim previousImage As System.Drawing.Image = picImage.Image
         ' The path depends on the working directory, not the program's folder, as in
