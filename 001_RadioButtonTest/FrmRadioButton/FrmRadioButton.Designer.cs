@@ -20,7 +20,7 @@ namespace RadioButtonTest
 		{
 			if (disposing)
 			{
-				if (!(components == null))
+				if (components != null)
 				{
 					components.Dispose();
 				}
@@ -112,13 +112,7 @@ namespace RadioButtonTest
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_iconGroupBox != null)
-				{
-				}
 				_iconGroupBox = value;
-				if (_iconGroupBox != null)
-				{
-				}
 			}
 		}
 		private RadioButton _radQuestion;
@@ -176,13 +170,7 @@ namespace RadioButtonTest
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_buttonTypeGroupBox != null)
-				{
-				}
 				_buttonTypeGroupBox = value;
-				if (_buttonTypeGroupBox != null)
-				{
-				}
 			}
 		}
 		private RadioButton _radRetryCancel;
@@ -416,13 +404,7 @@ namespace RadioButtonTest
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				if (_lblDisplay != null)
-				{
-				}
 				_lblDisplay = value;
-				if (_lblDisplay != null)
-				{
-				}
 			}
 		}
 		// NOTE: The following procedure is required by the Windows Form Designer
@@ -639,7 +621,7 @@ namespace RadioButtonTest
 			}
 		}
 		
-		#region		VB Event Handling Methods
+		#region		Event Handling Methods
 		
 		private void radOk_CheckedChanged(object sender, EventArgs e)
 		{
