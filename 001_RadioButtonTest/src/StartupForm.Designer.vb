@@ -15,7 +15,7 @@ Namespace RadioButtonTest
             Me.radAbortRetryIgnore = New System.Windows.Forms.RadioButton
             Me.radStop = New System.Windows.Forms.RadioButton
             Me.radYesNo = New System.Windows.Forms.RadioButton
-            Me.cboIcon = New System.Windows.Forms.GroupBox
+            Me.iconGroupBox = New System.Windows.Forms.GroupBox
             Me.radWarning = New System.Windows.Forms.RadioButton
             Me.radQuestion = New System.Windows.Forms.RadioButton
             Me.radInformation = New System.Windows.Forms.RadioButton
@@ -27,11 +27,11 @@ Namespace RadioButtonTest
             Me.radOk = New System.Windows.Forms.RadioButton
             Me.cmdDisplay = New System.Windows.Forms.Button
             Me.lblDisplay = New System.Windows.Forms.Label
-            Me.cboButtonType = New System.Windows.Forms.GroupBox
+            Me.buttonTypeGroupBox = New System.Windows.Forms.GroupBox
             Me.radRetryCancel = New System.Windows.Forms.RadioButton
             Me.radOkCancel = New System.Windows.Forms.RadioButton
-            Me.cboIcon.SuspendLayout()
-            Me.cboButtonType.SuspendLayout()
+            Me.iconGroupBox.SuspendLayout()
+            Me.buttonTypeGroupBox.SuspendLayout()
             Me.SuspendLayout()
             '
             'radAbortRetryIgnore
@@ -58,15 +58,15 @@ Namespace RadioButtonTest
             Me.radYesNo.TabIndex = 4
             Me.radYesNo.Text = "YesNo"
             '
-            'cboIcon
+            'iconGroupBox
             '
-            Me.cboIcon.Controls.AddRange(New System.Windows.Forms.Control() {Me.radWarning, Me.radStop, Me.radQuestion, Me.radInformation, Me.radHand, Me.radExclamation, Me.radError, Me.radAsterisk})
-            Me.cboIcon.Location = New System.Drawing.Point(200, 16)
-            Me.cboIcon.Name = "cboIcon"
-            Me.cboIcon.Size = New System.Drawing.Size(160, 304)
-            Me.cboIcon.TabIndex = 3
-            Me.cboIcon.TabStop = False
-            Me.cboIcon.Text = "Icon"
+            Me.iconGroupBox.Controls.AddRange(New System.Windows.Forms.Control() {Me.radWarning, Me.radStop, Me.radQuestion, Me.radInformation, Me.radHand, Me.radExclamation, Me.radError, Me.radAsterisk})
+            Me.iconGroupBox.Location = New System.Drawing.Point(200, 16)
+            Me.iconGroupBox.Name = "iconGroupBox"
+            Me.iconGroupBox.Size = New System.Drawing.Size(160, 304)
+            Me.iconGroupBox.TabIndex = 3
+            Me.iconGroupBox.TabStop = False
+            Me.iconGroupBox.Text = "Icon"
             '
             'radWarning
             '
@@ -155,15 +155,15 @@ Namespace RadioButtonTest
             Me.lblDisplay.Size = New System.Drawing.Size(144, 24)
             Me.lblDisplay.TabIndex = 5
             '
-            'cboButtonType
+            'buttonTypeGroupBox
             '
-            Me.cboButtonType.Controls.AddRange(New System.Windows.Forms.Control() {Me.radRetryCancel, Me.radYesNo, Me.radYesNoCancel, Me.radAbortRetryIgnore, Me.radOkCancel, Me.radOk})
-            Me.cboButtonType.Location = New System.Drawing.Point(16, 16)
-            Me.cboButtonType.Name = "cboButtonType"
-            Me.cboButtonType.Size = New System.Drawing.Size(144, 216)
-            Me.cboButtonType.TabIndex = 2
-            Me.cboButtonType.TabStop = False
-            Me.cboButtonType.Text = "Button Type"
+            Me.buttonTypeGroupBox.Controls.AddRange(New System.Windows.Forms.Control() {Me.radRetryCancel, Me.radYesNo, Me.radYesNoCancel, Me.radAbortRetryIgnore, Me.radOkCancel, Me.radOk})
+            Me.buttonTypeGroupBox.Location = New System.Drawing.Point(16, 16)
+            Me.buttonTypeGroupBox.Name = "buttonTypeGroupBox"
+            Me.buttonTypeGroupBox.Size = New System.Drawing.Size(144, 216)
+            Me.buttonTypeGroupBox.TabIndex = 2
+            Me.buttonTypeGroupBox.TabStop = False
+            Me.buttonTypeGroupBox.Text = "Button Type"
             '
             'radRetryCancel
             '
@@ -185,11 +185,11 @@ Namespace RadioButtonTest
             '
             Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
             Me.ClientSize = New System.Drawing.Size(384, 333)
-            Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblDisplay, Me.cboIcon, Me.cboButtonType, Me.cmdDisplay})
+            Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblDisplay, Me.iconGroupBox, Me.buttonTypeGroupBox, Me.cmdDisplay})
             Me.Name = "FrmRadioButton"
             Me.Text = "RadioButtonTest"
-            Me.cboIcon.ResumeLayout(False)
-            Me.cboButtonType.ResumeLayout(False)
+            Me.iconGroupBox.ResumeLayout(False)
+            Me.buttonTypeGroupBox.ResumeLayout(False)
             Me.ResumeLayout(False)
 
         End Sub
@@ -199,7 +199,7 @@ Namespace RadioButtonTest
 		Friend WithEvents radAbortRetryIgnore As System.Windows.Forms.RadioButton
 		Friend WithEvents radStop As System.Windows.Forms.RadioButton
 		Friend WithEvents radYesNo As System.Windows.Forms.RadioButton
-		Friend WithEvents cboIcon As System.Windows.Forms.GroupBox
+		Friend WithEvents iconGroupBox As System.Windows.Forms.GroupBox
 		Friend WithEvents radWarning As System.Windows.Forms.RadioButton
 		Friend WithEvents radQuestion As System.Windows.Forms.RadioButton
 		Friend WithEvents radInformation As System.Windows.Forms.RadioButton
@@ -211,7 +211,7 @@ Namespace RadioButtonTest
 		Friend WithEvents radOk As System.Windows.Forms.RadioButton
 		Friend WithEvents cmdDisplay As System.Windows.Forms.Button
 		Friend WithEvents lblDisplay As System.Windows.Forms.Label
-		Friend WithEvents cboButtonType As System.Windows.Forms.GroupBox
+		Friend WithEvents buttonTypeGroupBox As System.Windows.Forms.GroupBox
 		Friend WithEvents radRetryCancel As System.Windows.Forms.RadioButton
 		Friend WithEvents radOkCancel As System.Windows.Forms.RadioButton
 

@@ -11,7 +11,7 @@ Partial Public Class _Deleted
 		.radAbortRetryIgnore = New System.Windows.Forms.RadioButton()
 		.radStop = New System.Windows.Forms.RadioButton()
 		.radYesNo = New System.Windows.Forms.RadioButton()
-		.cboIcon = New System.Windows.Forms.GroupBox()
+		.iconGroupBox = New System.Windows.Forms.GroupBox()
 		.radWarning = New System.Windows.Forms.RadioButton()
 		.radQuestion = New System.Windows.Forms.RadioButton()
 		.radInformation = New System.Windows.Forms.RadioButton()
@@ -23,11 +23,11 @@ Partial Public Class _Deleted
 		.radOk = New System.Windows.Forms.RadioButton()
 		.cmdDisplay = New System.Windows.Forms.Button()
 		.lblDisplay = New System.Windows.Forms.Label()
-		.cboButtonType = New System.Windows.Forms.GroupBox()
+		.buttonTypeGroupBox = New System.Windows.Forms.GroupBox()
 		.radRetryCancel = New System.Windows.Forms.RadioButton()
 		.radOkCancel = New System.Windows.Forms.RadioButton()
-		.cboIcon.SuspendLayout()
-		.cboButtonType.SuspendLayout()
+		.iconGroupBox.SuspendLayout()
+		.buttonTypeGroupBox.SuspendLayout()
 		Me.SuspendLayout()
 		' 
 		' radAbortRetryIgnore
@@ -54,15 +54,15 @@ Partial Public Class _Deleted
 		.radYesNo.TabIndex = 4
 		.radYesNo.Text = "YesNo"
 		' 
-		' cboIcon
+		' iconGroupBox
 		' 
-		.cboIcon.Controls.AddRange((New System.Windows.Forms.Control() { .radWarning, .radStop, .radQuestion, .radInformation, .radHand, .radExclamation, .radError, .radAsterisk}))
-		.cboIcon.Location = New System.Drawing.Point(200, 16)
-		.cboIcon.Name = "cboIcon"
-		.cboIcon.Size = New System.Drawing.Size(160, 304)
-		.cboIcon.TabIndex = 3
-		.cboIcon.TabStop = False
-		.cboIcon.Text = "Icon"
+		.iconGroupBox.Controls.AddRange((New System.Windows.Forms.Control() { .radWarning, .radStop, .radQuestion, .radInformation, .radHand, .radExclamation, .radError, .radAsterisk}))
+		.iconGroupBox.Location = New System.Drawing.Point(200, 16)
+		.iconGroupBox.Name = "iconGroupBox"
+		.iconGroupBox.Size = New System.Drawing.Size(160, 304)
+		.iconGroupBox.TabIndex = 3
+		.iconGroupBox.TabStop = False
+		.iconGroupBox.Text = "Icon"
 		' 
 		' radWarning
 		' 
@@ -151,15 +151,15 @@ Partial Public Class _Deleted
 		.lblDisplay.Size = New System.Drawing.Size(144, 24)
 		.lblDisplay.TabIndex = 5
 		' 
-		' cboButtonType
+		' buttonTypeGroupBox
 		' 
-		.cboButtonType.Controls.AddRange((New System.Windows.Forms.Control() { .radRetryCancel, .radYesNo, .radYesNoCancel, .radAbortRetryIgnore, .radOkCancel, .radOk}))
-		.cboButtonType.Location = New System.Drawing.Point(16, 16)
-		.cboButtonType.Name = "cboButtonType"
-		.cboButtonType.Size = New System.Drawing.Size(144, 216)
-		.cboButtonType.TabIndex = 2
-		.cboButtonType.TabStop = False
-		.cboButtonType.Text = "Button Type"
+		.buttonTypeGroupBox.Controls.AddRange((New System.Windows.Forms.Control() { .radRetryCancel, .radYesNo, .radYesNoCancel, .radAbortRetryIgnore, .radOkCancel, .radOk}))
+		.buttonTypeGroupBox.Location = New System.Drawing.Point(16, 16)
+		.buttonTypeGroupBox.Name = "buttonTypeGroupBox"
+		.buttonTypeGroupBox.Size = New System.Drawing.Size(144, 216)
+		.buttonTypeGroupBox.TabIndex = 2
+		.buttonTypeGroupBox.TabStop = False
+		.buttonTypeGroupBox.Text = "Button Type"
 		' 
 		' radRetryCancel
 		' 
@@ -181,11 +181,11 @@ Partial Public Class _Deleted
 		' 
 		Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
 		Me.ClientSize = New System.Drawing.Size(384, 333)
-		Me.Controls.AddRange((New System.Windows.Forms.Control() { .lblDisplay, .cboIcon, .cboButtonType, .cmdDisplay}))
+		Me.Controls.AddRange((New System.Windows.Forms.Control() { .lblDisplay, .iconGroupBox, .buttonTypeGroupBox, .cmdDisplay}))
 		Me.Name = "FrmRadioButton"
 		Me.Text = "RadioButtonTest"
-		.cboIcon.ResumeLayout(False)
-		.cboButtonType.ResumeLayout(False)
+		.iconGroupBox.ResumeLayout(False)
+		.buttonTypeGroupBox.ResumeLayout(False)
 		Me.ResumeLayout(False)
 		End With
 	End Sub
