@@ -28,26 +28,10 @@ Public Class myExitButton
     End Sub
 
     ''' <summary>
-    ''' Returns the direct parent if it is a Form. Otherwise it walks up the parents and returns the
-    ''' first Form found, or Nothing.
+    ''' Returns the nearest Form among the parents, or Nothing.
     ''' </summary>
     Private Function GetParentForm()
-        Dim c As System.Windows.Forms.Control
-        c = Me.Parent
-        If TypeOf c Is System.Windows.Forms.Form Then
-            Return CType(c, System.Windows.Forms.Form)
-        End If
-
-        Do
-            If Not c Is Nothing Then c = c.Parent
-            If Not c Is Nothing Then
-                If TypeOf c Is System.Windows.Forms.Form Then
-                    Return CType(c, System.Windows.Forms.Form)
-                End If
-            End If
-        Loop Until c Is Nothing
-        Return Nothing
-
+        Return Me.FindForm()
     End Function
 
 End Class 
